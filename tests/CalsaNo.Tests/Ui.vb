@@ -1,0 +1,79 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers the program's modal dialogs as a user would: a timer on the test's own thread finds
+''' each modal form as it opens, notes its text and hands it the next reply; with none left it
+''' presses OK.
+''' </summary>
+Public Class Answers
+    Implements IDisposable
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly Replies As Queue(Of Action(Of Form))
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private WithEvents Ticker As New Timer With {.Interval = 50}
+
+    Public Sub New(ParamArray replies() As Action(Of Form))
+        Me.Replies = New Queue(Of Action(Of Form))(replies)
+        Ticker.Start()
+    End Sub
+
+    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.Visible AndAlso Answered.Add(f) Then
+                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Seen.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                If Replies.Count > 0 Then Replies.Dequeue()(f) Else f.DialogResult = DialogResult.OK
+                Return
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ticker.Dispose()
+    End Sub
+End Class
+
+Public Module Ui
+    Public Const Disclaimer As String = "Always verify flow calculations by experiment. The Solravio Company expects the users of this calculator to be responsible for proper design and fabrication of their systems."
+    Public Const VNote As String = "V-Factor is meant for restrictor calculations.  If you are not calculating a restrictor, the recommended setting is on manual with a value of one."
+
+    ''' <summary>A reply that presses a dialog's button by its text.</summary>
+    Public Function Press(text As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim b = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(c) c.Text = text)
+                   If b IsNot Nothing Then b.PerformClick() Else f.DialogResult = If(text = "Cancel", DialogResult.Cancel, DialogResult.OK)
+               End Sub
+    End Function
+
+    Public Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>Clicks a button, answering the dialogs it opens; returns their texts.</summary>
+    Public Function Click(b As Object, ParamArray replies() As Action(Of Form)) As List(Of String)
+        Using a As New Answers(replies)
+            b.PerformClick()
+            Return a.Seen
+        End Using
+    End Function
+
+    ''' <summary>Opens the main window as Main does and closes the intro with its OK.</summary>
+    Public Function Open(Optional tab As Integer = 0) As Form1
+        Dim main As New Form1()
+        main.Show()
+        Application.OpenForms.OfType(Of FRMIntro)().Single().pbIntroOK.PerformClick()
+        main.TabControl1.SelectedIndex = tab
+        Application.DoEvents()
+        Return main
+    End Function
+End Module
+
+''' <summary>Closes whatever windows a test leaves open.</summary>
+Public MustInherit Class UiTest
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
