@@ -883,7 +883,7 @@ Partial Public Class Form1
         '
         Me.cbGLGasSel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbGLGasSel.ItemHeight = 16
-        Me.cbGLGasSel.Items.AddRange(New Object() {"Air", "Hydrogen", "Helium", "Neon", "Natural Gas", "Nitrogen", "Carbon Monoxide", "Ethane", "Oxygen", "Argon", "Carbon Dioxide", "Nitrous Oxide", "Sulphur Dioxide", "Freon-12"})
+        Me.cbGLGasSel.Items.AddRange(New Object() {"Air", "Hydrogen", "Helium", "Neon", "Natural Gas", "Nitrogen", "Carbon Monoxide", "Ethane", "Oxygen", "Argon", "Carbon Dioxide", "Nitrous Oxide", "Sulphur Dioxide", "Freon-12", "Other"})
         Me.cbGLGasSel.Location = New System.Drawing.Point(160, 24)
         Me.cbGLGasSel.Name = "cbGLGasSel"
         Me.cbGLGasSel.Size = New System.Drawing.Size(144, 24)

@@ -222,6 +222,20 @@ SkipCalc:
                 GLPcrit = 580
                 GasTLL = 0
                 GasTUL = 400
+            ' A gas added through AddGasPop. Its ratios follow choked flow, with C(k) = sqrt(k) *
+            ' (2 / (k + 1)) ^ ((k + 1) / (2 * (k - 1))), which tends to e^-0.5 as k goes to 1. Air,
+            ' MW 28.96 and k 1.4, gives 271 and 43.8.
+            Case 14
+                Dim GLCk As Double
+                If KRatio = 1 Then
+                    GLCk = Math.Exp(-0.5)
+                Else
+                    GLCk = Math.Sqrt(KRatio) * (2 / (KRatio + 1)) ^ ((KRatio + 1) / (2 * (KRatio - 1)))
+                End If
+                GLVolRatio = 2130 * GLCk / Math.Sqrt(MolecularWeight)
+                GLGraRatio = 11.9 * GLCk * Math.Sqrt(MolecularWeight)
+                GasTLL = -460
+                GasTUL = 500
             ' The fallback ratios of 1 keep GLKConst nonzero, because it is used as a divisor when
             ' solving for upstream pressure.
             Case Else
@@ -322,6 +336,11 @@ SkipCalc:
             Me.tbGLTCrit.Text = Format(((GLTcrit - 32) * (5 / 9)), "####")
         Else
             Me.tbGLTCrit.Text = Format(GLTcrit, "####")
+        End If
+        ' The critical point of an added gas is unknown, so its boxes stay blank.
+        If Me.cbGLGasSel.SelectedIndex = 14 Then
+            Me.tbGLTCrit.Text = ""
+            Me.tbGLPCrit.Text = ""
         End If
     End Function
     ''' <summary>
@@ -487,6 +506,16 @@ LLCalcLblSkipEnd:
     End Sub
     Private Sub cbGLGasSel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGLGasSel.SelectedIndexChanged
         'Simply, whenever something to effect the K Constant is changed because we need to re-calculate it
+        ' Index 14 is the user-added gas. A cancelled AddGasPop hands back zeros, so the list
+        ' returns to the first gas.
+        If cbGLGasSel.SelectedIndex = 14 Then
+            Dim newGasform As New AddGasPop
+            newGasform.ShowDialog()
+            If AddGasCanceled Or MolecularWeight = 0 Then
+                cbGLGasSel.SelectedIndex = 0
+                Exit Sub
+            End If
+        End If
         GLKEvaluation()
         GLUnits()
         Me.tbGLOut1.Text = ""

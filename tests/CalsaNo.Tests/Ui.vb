@@ -10,6 +10,7 @@ Public Class Answers
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly Replies As Queue(Of Action(Of Form))
     Private ReadOnly Answered As New HashSet(Of Form)
+    Private ReadOnly Waits As New Dictionary(Of Form, Integer)
     Private WithEvents Ticker As New Timer With {.Interval = 50}
 
     Public Sub New(ParamArray replies() As Action(Of Form))
@@ -22,8 +23,17 @@ Public Class Answers
             If f.Modal AndAlso f.Visible AndAlso Answered.Add(f) Then
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Seen.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
-                If Replies.Count > 0 Then Replies.Dequeue()(f) Else f.DialogResult = DialogResult.OK
+                ' A reply runs once this tick is over, so that the timer can answer the dialogs it opens.
+                Dim reply = If(Replies.Count > 0, Replies.Dequeue(), Sub(d As Form) d.DialogResult = DialogResult.OK)
+                f.BeginInvoke(reply, f)
                 Return
+            ElseIf f.Modal AndAlso f.Visible AndAlso Answered.Contains(f) Then
+                ' A reply that did not close its dialog: note it and close it, so no test hangs.
+                Waits(f) = If(Waits.ContainsKey(f), Waits(f), 0) + 1
+                If Waits(f) = 60 Then
+                    Seen.Add("left open: " & f.Text)
+                    f.DialogResult = DialogResult.Cancel
+                End If
             End If
         Next
     End Sub
@@ -49,12 +59,16 @@ Public Module Ui
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
-    ''' <summary>Clicks a button, answering the dialogs it opens; returns their texts.</summary>
-    Public Function Click(b As Object, ParamArray replies() As Action(Of Form)) As List(Of String)
+    ''' <summary>Runs a user's action, answering the dialogs it opens; returns their texts.</summary>
+    Public Function Answer(act As Action, ParamArray replies() As Action(Of Form)) As List(Of String)
         Using a As New Answers(replies)
-            b.PerformClick()
+            act()
             Return a.Seen
         End Using
+    End Function
+
+    Public Function Click(b As Object, ParamArray replies() As Action(Of Form)) As List(Of String)
+        Return Answer(Sub() b.PerformClick(), replies)
     End Function
 
     ''' <summary>Opens the main window as Main does and closes the intro with its OK.</summary>
