@@ -38,8 +38,16 @@ Public Class Answers
         Next
     End Sub
 
+    ''' <summary>
+    ''' The answered dialogs are let go of their owners here: under Mono a form that is finalized
+    ''' with an owner lays that owner out again from the finalizer thread, which fails once the
+    ''' owner is gone.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()
+        For Each f In Answered
+            f.Owner = Nothing
+        Next
     End Sub
 End Class
 
