@@ -41,6 +41,7 @@ Public Class AddGasPop
 
         MolecularWeight = inMW
         KRatio = inKRatio
+        AddGasCanceled = False
         Me.Close()
 
     End Sub
@@ -56,10 +57,10 @@ Public Class AddGasPop
     End Sub
 
     ''' <summary>
-    ''' Reset on every opening so an earlier cancel does not carry over; a successful OK leaves it
-    ''' False.
+    ''' Set on every opening, so that closing the window any way but OK counts as a cancel; a
+    ''' successful OK sets it back to False.
     ''' </summary>
     Private Sub AddGasPop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddGasCanceled = False
+        AddGasCanceled = True
     End Sub
 End Class

@@ -61,6 +61,7 @@ Partial Public Class Form1
                 TempF = (TempIn - 273) * 1.8 + 32
             Case Else
                 MsgBox("Error Converting temperature.  Assuming deg F.", 0)
+                TempF = TempIn
         End Select
         LLTempConvert = CDbl(TempF)
     End Function
@@ -140,8 +141,12 @@ Partial Public Class Form1
         ' Must run first. It sets LiqTLL and LiqTUL, used by the range checks just below, and SGM,
         ' SGB, VISCM and VISCB, used by the property correlations.
         LLFluidProp()   'Sets global variables SGM, SGB, VISCM, VISCB and UserFluid.
-        ' CDbl throws on empty or non-numeric text. The Val calls used for the other boxes read
-        ' such text as 0 instead.
+        ' CDbl throws on empty or non-numeric text, so such a temperature is refused first. The Val
+        ' calls used for the other boxes read such text as 0 instead.
+        If Not IsNumeric(Me.tbLLTemp.Text) Then
+            MsgBox("Please check that all boxes are filled in correctly.", 0)
+            Exit Function
+        End If
         TempF = LLTempConvert(CDbl(Me.tbLLTemp.Text))
         Dim TempWarning As String
         If TempF < LiqTLL Then
@@ -183,7 +188,7 @@ Partial Public Class Form1
                 ElseIf LLArnoldvis >= 100 And LLArnoldvis < 100000 Then
                     Me.tbLLVC.Text = Format(LLArnoldvis, "####")
                 Else
-                    Me.tbLLVC.Text = Format(LLArnoldvis, "# e #####")
+                    Me.tbLLVC.Text = Format(LLArnoldvis, "0.0e+0")
                 End If
             End If
             'Multiply as appropriate under this line.
@@ -225,6 +230,7 @@ Partial Public Class Form1
                             VFact = Val(Me.tbLLVFac.Text)
                         Else
                             MsgBox("Please select V-Factor determination method.")
+                            Exit Function
                         End If
                         If LLGrav = False Then 'Use standard form
                             ' Lohms = 20 * V / Flow * sqrt(dP / SG). With 25 psi, SG 1, V 1 and 10
@@ -255,6 +261,7 @@ Partial Public Class Form1
                             VFact = Val(Me.tbLLVFac.Text)
                         Else
                             MsgBox("Please select V-Factor determination method.")
+                            Exit Function
                         End If
                         If LLGrav = False Then 'Use standard form
                             ' Same equation solved for flow, then divided by LLFlowMult to return
@@ -328,7 +335,7 @@ Partial Public Class Form1
                             ' Upstream is the downstream pressure plus the solved drop, converted
                             ' back to the selected pressure unit.
                             UpPres = (DiffPres + DownPres) / PresMult
-                            Me.tbLLOut1.Text = myLohmRnd(UpPres)
+                            Me.tbLLOut1.Text = ""
                             If isRid(myLohmRnd(UpPres)) Then
                                 MsgBox("The number is very large.  Please try using different units.", 0)
                             Else
@@ -702,7 +709,7 @@ Partial Public Class Form1
         'Convert to Fahrenheit (since GTN figures use F)
         If Me.cbGLTUnit.SelectedIndex = 1 Then
             ' Only index 1 is converted from Celsius; every other index is taken as deg F. 20 C
-            ' gives 68 F. CDec throws on non-numeric text, and nothing here catches it.
+            ' gives 68 F. CDec throws on non-numeric text, which GLCalculate refuses before this.
             TempF = CDbl(Me.tbGLTemp.Text) * 1.8 + 32 'convert C to F
         Else
             TempF = CStr(Me.tbGLTemp.Text)

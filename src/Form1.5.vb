@@ -16,7 +16,7 @@ Partial Public Class Form1
         Dim Temperature, UpPressure, DnPressure, SpecificMass, ReturnStr As Object
         Dim SonicFlow As Boolean
         BadString = False
-        If tbGLIn1.Text = "" Or tbGLIn2.Text = "" Or tbGLIn3.Text = "" Or tbGLTemp.Text = "" Then
+        If Not IsNumeric(tbGLIn1.Text) Or Not IsNumeric(tbGLIn2.Text) Or Not IsNumeric(tbGLIn3.Text) Or Not IsNumeric(tbGLTemp.Text) Then
             MsgBox("Please check that all boxes are filled in correctly.")
             BadString = True
         End If
@@ -67,7 +67,7 @@ Partial Public Class Form1
             ReturnStr = GasLohmsFlow(GLKConst, SpecificMass, UpPressure, DnPressure, tbGLIn3.Text, SonicFlow)
         ElseIf rbGLUpPres.Checked Then
             If UsePSIG Then
-                DnPressure = Val(tbGLIn2.Text) + 14.7
+                DnPressure = Val(tbGLIn2.Text) + 14.696704
             Else
                 DnPressure = Val(tbGLIn2.Text)
             End If

@@ -25,6 +25,10 @@ Public Class AddGasTests
         main.cbGLGasSel.SelectedIndex = 0
         Answer(Sub() main.cbGLGasSel.SelectedIndex = 14, Typed("28.96", "1", "Okay"))
         Assert.Equal(" 240", main.tbGLK.Text)
+        ' Closing the window with its title-bar button is a cancel, though a gas was added before.
+        main.cbGLGasSel.SelectedIndex = 0
+        Answer(Sub() main.cbGLGasSel.SelectedIndex = 14, Sub(f) f.Close())
+        Assert.Equal("Air", main.cbGLGasSel.Text)
     End Sub
 
     <Fact>

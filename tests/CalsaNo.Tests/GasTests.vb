@@ -102,6 +102,8 @@ Public Class GasTests
         main.tbGLIn2.Text = "100"
         Assert.Equal({"Upstream pressure should be greater than downstream pressure."}, Click(main.pbGLCAL))
         main.tbGLIn2.Text = "14.7"
+        main.tbGLTemp.Text = "abc"
+        Assert.Equal({"Please check that all boxes are filled in correctly."}, Click(main.pbGLCAL))
         main.tbGLTemp.Text = "401"
         Assert.Equal({"Warning! Temperature may not be greater than  400 deg F."}, Click(main.pbGLCAL))
         main.cbGLGasSel.SelectedIndex = 4

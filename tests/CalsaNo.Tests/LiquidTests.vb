@@ -130,6 +130,8 @@ Public Class LiquidTests
         main.tbLLIn2.Text = "25"
         Assert.Equal({"Upstream pressure should be greater than the downstream pressure."}, Click(main.pbLLCalc))
         main.tbLLIn2.Text = "0"
+        main.tbLLTemp.Text = ""
+        Assert.Equal({"Please check that all boxes are filled in correctly."}, Click(main.pbLLCalc))
         main.tbLLTemp.Text = "401"
         Assert.Equal({"Warning! Temperature may not be greater than  400 deg F."}, Click(main.pbLLCalc))
         main.tbLLTemp.Text = "31"
