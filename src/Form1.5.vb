@@ -506,12 +506,12 @@ LLCalcLblSkipEnd:
     End Sub
     Private Sub cbGLGasSel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGLGasSel.SelectedIndexChanged
         'Simply, whenever something to effect the K Constant is changed because we need to re-calculate it
-        ' Index 14 is the user-added gas. A cancelled AddGasPop hands back zeros, so the list
-        ' returns to the first gas.
+        ' Index 14 is the user-added gas. AddGasPop leaves AddGasCanceled set unless its OK handed
+        ' a gas back, and then the list returns to the first gas.
         If cbGLGasSel.SelectedIndex = 14 Then
             Dim newGasform As New AddGasPop
             newGasform.ShowDialog()
-            If AddGasCanceled Or MolecularWeight = 0 Then
+            If AddGasCanceled Then
                 cbGLGasSel.SelectedIndex = 0
                 Exit Sub
             End If
