@@ -2,6 +2,10 @@ Imports System.Drawing.Printing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region "Global Form Contoles"
+
+#End Region
+
     ''' <summary>
     ''' Declared As Object, so these start as Nothing and any arithmetic on them is late-bound,
     ''' resolved at run time rather than checked when compiled.
