@@ -367,7 +367,6 @@ Partial Public Class Form1
         '*****************************************************************
         Dim Upper, Lower As Integer
         Dim VFact(9, 6) As Double
-        Dim euler As Double
         Dim FindVFact, FindVFactOrig As Double
         Dim PressInt As Double
         Dim UpperP, LowerP As Double
@@ -383,47 +382,44 @@ Partial Public Class Form1
              {0, 6.6799, -1.04 * 10 ^ -3, 2.643 * 10 ^ -3, -1.58 * 10 ^ -3, 3.366 * 10 ^ -4, -2.338 * 10 ^ -5}, _
              {0, 6.68, 0, 0, 0, 0, 0}}
         'VFact for long radius ells =====
-        euler = 2.718282
         FindVFact = 0
-        Dim PresChk As Double
-        PresChk = DifPres
         ' Below 0.1 psid Upper stays 0, interpolation is skipped and 0 is returned. Callers treat
         ' a V-factor of 0 as a failure.
-        If PresChk < 0.1 Then
+        If DifPres < 0.1 Then
             MsgBox("Warning!  Pressure difference cannot be below 0.1 psid to calculate V-Factor.")
-        ElseIf PresChk < 1 Then
+        ElseIf DifPres < 1 Then
             UpperP = 1
             LowerP = 0.1
             Upper = 1
-        ElseIf PresChk < 6 Then
+        ElseIf DifPres < 6 Then
             UpperP = 6
             LowerP = 1
             Upper = 2
-        ElseIf PresChk < 25 Then
+        ElseIf DifPres < 25 Then
             UpperP = 25
             LowerP = 6
             Upper = 3
-        ElseIf PresChk < 100 Then
+        ElseIf DifPres < 100 Then
             UpperP = 100
             LowerP = 25
             Upper = 4
-        ElseIf PresChk < 400 Then
+        ElseIf DifPres < 400 Then
             UpperP = 400
             LowerP = 100
             Upper = 5
-        ElseIf PresChk < 1000 Then
+        ElseIf DifPres < 1000 Then
             UpperP = 1000
             LowerP = 400
             Upper = 6
-        ElseIf PresChk < 3000 Then
+        ElseIf DifPres < 3000 Then
             UpperP = 3000
             LowerP = 1000
             Upper = 7
-        ElseIf PresChk <= 10000 Then
+        ElseIf DifPres <= 10000 Then
             UpperP = 10000
             LowerP = 3000
             Upper = 8
-        ElseIf PresChk > 10000 Then
+        ElseIf DifPres > 10000 Then
             FindVFact = 1                   'If flow is laminar ignore
         Else
             MsgBox("Error Calculating V-Factor!")
@@ -712,7 +708,7 @@ Partial Public Class Form1
             ' gives 68 F. CDec throws on non-numeric text, which GLCalculate refuses before this.
             TempF = CDbl(Me.tbGLTemp.Text) * 1.8 + 32 'convert C to F
         Else
-            TempF = CStr(Me.tbGLTemp.Text)
+            TempF = Me.tbGLTemp.Text
         End If
         glTempF = CDec(TempF)
         Exit Function
@@ -729,9 +725,7 @@ Partial Public Class Form1
             GLTCFCalc = 1
             Exit Function
         End If
-        Dim Tcf As Object
-        Tcf = Math.Sqrt(530 / (CDec(temperature) + 460))
-        GLTCFCalc = CDec(Tcf)
+        GLTCFCalc = CDec(Math.Sqrt(530 / (temperature + 460)))
         Exit Function
     End Function
 
@@ -754,7 +748,7 @@ Partial Public Class Form1
             MsgBox("Error calculating sonic equation.  Check all numbers and try again.", 0)
             ' Any failure returns 0. This includes CDec of an infinite result when FlowOrLohms is
             ' 0 with Double inputs.
-            GasLohmsFlow = CDec("0")
+            GasLohmsFlow = 0
             Exit Function
         End Try
     End Function
