@@ -60,7 +60,7 @@ Partial Public Class Form1
             Case 3     'Kelvin
                 TempF = (TempIn - 273) * 1.8 + 32
             Case Else
-                MsgBox("Error Converting temperature.  Assuming deg F.", 0)
+                MsgBox("Error Converting temperature.  Assuming deg F.", MsgBoxStyle.OkOnly)
                 TempF = TempIn
         End Select
         LLTempConvert = CDbl(TempF)
@@ -144,19 +144,19 @@ Partial Public Class Form1
         ' CDbl throws on empty or non-numeric text, so such a temperature is refused first. The Val
         ' calls used for the other boxes read such text as 0 instead.
         If Not IsNumeric(Me.tbLLTemp.Text) Then
-            MsgBox("Please check that all boxes are filled in correctly.", 0)
+            MsgBox("Please check that all boxes are filled in correctly.", MsgBoxStyle.OkOnly)
             Exit Function
         End If
         TempF = LLTempConvert(CDbl(Me.tbLLTemp.Text))
         Dim TempWarning As String
         If TempF < LiqTLL Then
             TempWarning = "Warning! Temperature may not be less than " & Str(LiqTLL) & " deg F."
-            MsgBox(TempWarning, 0)
+            MsgBox(TempWarning, MsgBoxStyle.OkOnly)
             ErrTemperature = True
         End If
         If TempF > LiqTUL Then
             TempWarning = "Warning! Temperature may not be greater than " & Str(LiqTUL) & " deg F."
-            MsgBox(TempWarning, 0)
+            MsgBox(TempWarning, MsgBoxStyle.OkOnly)
             ErrTemperature = True
         End If
         'Do specific gravity
@@ -201,7 +201,7 @@ Partial Public Class Form1
                 PresMult = LLPresMul()      'Mult to make pres into psig absolute.
                 'Check that everything has been filled in.'
                 If Me.tbLLIn1.Text = "" Or Me.tbLLIn2.Text = "" Or Me.tbLLIn3.Text = "" Then
-                    MsgBox("Please check that all boxes are filled in correctly.", 0)
+                    MsgBox("Please check that all boxes are filled in correctly.", MsgBoxStyle.OkOnly)
                     ErrTemperature = True
                 End If
                 'Check that upstream pressure is greater than downstream
@@ -241,7 +241,7 @@ Partial Public Class Form1
                             Lohms = 10000 * VFact / Flow * Math.Sqrt(DiffPres * LLSpecGrav)
                         End If
                         If isRid(myLohmRnd(Lohms)) Then
-                            MsgBox("The answer is very large.  Please try using different units.", 0)
+                            MsgBox("The answer is very large.  Please try using different units.", MsgBoxStyle.OkOnly)
                         Else
                             Me.tbLLOut1.Text = myLohmRnd(Lohms)
                         End If
@@ -271,7 +271,7 @@ Partial Public Class Form1
                             Flow = 10000 * VFact / Lohms * Math.Sqrt(DiffPres * LLSpecGrav) / LLFlowMult
                         End If
                         If isRid(myLohmRnd(Flow)) Then
-                            MsgBox("The number is very large.  Please try using different units.", 0)
+                            MsgBox("The number is very large.  Please try using different units.", MsgBoxStyle.OkOnly)
                         Else
                             Me.tbLLOut1.Text = myLohmRnd(Flow)
                         End If
@@ -321,7 +321,7 @@ Partial Public Class Form1
                                 End If
                             Loop Until IterLoop > 500 Or ITerr = True
                             If ErrTemperature = True Then
-                                MsgBox("Error calculating V-Factor.  Please manually enter it.", 0)
+                                MsgBox("Error calculating V-Factor.  Please manually enter it.", MsgBoxStyle.OkOnly)
                             End If
                         End If
                         If ErrTemperature = True Then
@@ -337,7 +337,7 @@ Partial Public Class Form1
                             UpPres = (DiffPres + DownPres) / PresMult
                             Me.tbLLOut1.Text = ""
                             If isRid(myLohmRnd(UpPres)) Then
-                                MsgBox("The number is very large.  Please try using different units.", 0)
+                                MsgBox("The number is very large.  Please try using different units.", MsgBoxStyle.OkOnly)
                             Else
                                 Me.tbLLOut1.Text = myLohmRnd(UpPres)
                             End If
@@ -598,7 +598,7 @@ Partial Public Class Form1
                 fSGB = 0
                 fVISCM = 0
                 fVISCB = 0
-                MsgBox("Error in reading fluid properties", 0)
+                MsgBox("Error in reading fluid properties", MsgBoxStyle.OkOnly)
                 LiqTUL = 400
                 LiqTLL = -65
         End Select
@@ -693,7 +693,7 @@ Partial Public Class Form1
                 Me.lbGLSon.Text = "Using subsonic equation"
             End If
         Catch ex As Exception
-            MsgBox("Check pressure values and try again.", 0)
+            MsgBox("Check pressure values and try again.", MsgBoxStyle.OkOnly)
         End Try
         Exit Function
     End Function
@@ -721,7 +721,7 @@ Partial Public Class Form1
     Public Function GLTCFCalc(ByVal temperature As Decimal) As Decimal
         'Take a temperature in F and calculates the temp correction factor.
         If temperature + 460 <= 0 Then
-            MsgBox("Please check the temperature.  It's a little low.", 0)
+            MsgBox("Please check the temperature.  It's a little low.", MsgBoxStyle.OkOnly)
             GLTCFCalc = 1
             Exit Function
         End If
@@ -745,7 +745,7 @@ Partial Public Class Form1
                 GasLohmsFlow = CDec(2 * k * Ft * Math.Sqrt(dp * DownPres) / FlowOrLohms)
             End If
         Catch ex As Exception
-            MsgBox("Error calculating sonic equation.  Check all numbers and try again.", 0)
+            MsgBox("Error calculating sonic equation.  Check all numbers and try again.", MsgBoxStyle.OkOnly)
             ' Any failure returns 0. This includes CDec of an infinite result when FlowOrLohms is
             ' 0 with Double inputs.
             GasLohmsFlow = 0
