@@ -11,7 +11,7 @@ Partial Class frmGLHelp
         MyBase.Dispose(disposing)
     End Sub
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents pbLLHClose As System.Windows.Forms.Button
+    Friend WithEvents pbGLHClose As System.Windows.Forms.Button
     Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
 
     'Required by the Windows Form Designer
@@ -23,7 +23,7 @@ Partial Class frmGLHelp
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
-        Me.pbLLHClose = New System.Windows.Forms.Button
+        Me.pbGLHClose = New System.Windows.Forms.Button
         Me.RichTextBox2 = New System.Windows.Forms.RichTextBox
         Me.SuspendLayout()
         '
@@ -44,14 +44,14 @@ Partial Class frmGLHelp
             " numeric data." & Global.Microsoft.VisualBasic.ChrW(10) & "6.  Click Calculate." & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10) & "Changing any " & _
             "parameters will require the solution to be recalculated."
         '
-        'pbLLHClose
+        'pbGLHClose
         '
-        Me.pbLLHClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pbLLHClose.Location = New System.Drawing.Point(96, 288)
-        Me.pbLLHClose.Name = "pbLLHClose"
-        Me.pbLLHClose.Size = New System.Drawing.Size(120, 48)
-        Me.pbLLHClose.TabIndex = 52
-        Me.pbLLHClose.Text = "Close"
+        Me.pbGLHClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.pbGLHClose.Location = New System.Drawing.Point(96, 288)
+        Me.pbGLHClose.Name = "pbGLHClose"
+        Me.pbGLHClose.Size = New System.Drawing.Size(120, 48)
+        Me.pbGLHClose.TabIndex = 52
+        Me.pbGLHClose.Text = "Close"
         '
         'RichTextBox2
         '
@@ -73,7 +73,7 @@ Partial Class frmGLHelp
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(304, 350)
-        Me.Controls.Add(Me.pbLLHClose)
+        Me.Controls.Add(Me.pbGLHClose)
         Me.Controls.Add(Me.RichTextBox1)
         Me.Controls.Add(Me.RichTextBox2)
         Me.MaximizeBox = False

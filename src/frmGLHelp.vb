@@ -9,10 +9,7 @@ Public Class frmGLHelp
 
     End Sub
 
-    ''' <summary>
-    ''' Handler keeps the liquid help name; it only closes this dialog.
-    ''' </summary>
-    Private Sub pbLLHClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLLHClose.Click
+    Private Sub pbGLHClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbGLHClose.Click
         Me.Close()
     End Sub
 
