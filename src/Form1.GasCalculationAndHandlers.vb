@@ -9,11 +9,11 @@ Partial Public Class Form1
 #End Region
 #Region "Gas Calculation"
     'This function basically does everything.  It checks that no part of the input is left blank,
-    'Then it figures the specific mass from temperature, then determines which flow equation to use,
+    'Then it figures the temperature correction factor, then determines which flow equation to use,
     'either sub/super sonic Lohms, or sub/super sonic Flowrate.
     Function GLCalculate()
         Dim BadString As Boolean
-        Dim Temperature, UpPressure, DnPressure, SpecificMass, ReturnStr As Object
+        Dim Temperature, UpPressure, DnPressure, TempCorrection, ReturnStr As Object
         Dim SonicFlow As Boolean
         BadString = False
         If Not IsNumeric(tbGLIn1.Text) Or Not IsNumeric(tbGLIn2.Text) Or Not IsNumeric(tbGLIn3.Text) Or Not IsNumeric(tbGLTemp.Text) Then
@@ -40,7 +40,7 @@ Partial Public Class Form1
             GoTo SkipCalc
         End If
         ' Runs only after the temperature passes the range check.
-        SpecificMass = GLTCFCalc(Temperature)
+        TempCorrection = GLTCFCalc(Temperature)
         If rbGLLohms.Checked Or rbGLFlow.Checked Then
             If UsePSIG Then
                 ' The equations use absolute pressure, so gauge inputs are raised by 14.696704
@@ -64,28 +64,28 @@ Partial Public Class Form1
             End If
             ' In3 holds the flowrate when Lohms is being solved and the Lohms value when flowrate
             ' is being solved, as set in GLUnits.
-            ReturnStr = GasLohmsFlow(GLKConst, SpecificMass, UpPressure, DnPressure, tbGLIn3.Text, SonicFlow)
+            ReturnStr = GasLohmsFlow(GLKConst, TempCorrection, UpPressure, DnPressure, tbGLIn3.Text, SonicFlow)
         ElseIf rbGLUpPres.Checked Then
             If UsePSIG Then
                 DnPressure = Val(tbGLIn2.Text) + 14.696704
             Else
                 DnPressure = Val(tbGLIn2.Text)
             End If
-            Dim SubEqUp, SupEqUp As Object
-            ' In this mode In1 holds Lohms and In3 holds the flowrate. P_up = L*Q / (K*SM).
-            SubEqUp = CDbl(tbGLIn1.Text) * CDbl(tbGLIn3.Text) / (GLKConst * SpecificMass)
-            ' P_up = P_dn + (L*Q)^2 / (4 * P_dn * (SM*K)^2). Example: L*Q = 100, SM*K = 1 and P_dn
+            Dim SonicEqUp, SubsonicEqUp As Object
+            ' In this mode In1 holds Lohms and In3 holds the flowrate. P_up = L*Q / (K*Ft).
+            SonicEqUp = CDbl(tbGLIn1.Text) * CDbl(tbGLIn3.Text) / (GLKConst * TempCorrection)
+            ' P_up = P_dn + (L*Q)^2 / (4 * P_dn * (Ft*K)^2). Example: L*Q = 100, Ft*K = 1 and P_dn
             ' = 50 give 50 + 10000/200 = 100.
-            SupEqUp = DnPressure + (CDbl(tbGLIn1.Text) * CDbl(tbGLIn3.Text)) ^ 2 / (4 * DnPressure * (SpecificMass * GLKConst) ^ 2)
+            SubsonicEqUp = DnPressure + (CDbl(tbGLIn1.Text) * CDbl(tbGLIn3.Text)) ^ 2 / (4 * DnPressure * (TempCorrection * GLKConst) ^ 2)
             ' The first estimate is compared with 1.9 times the downstream pressure to pick the
-            ' formula. Example: SubEqUp 90 and DnPressure 50 give 1.8, so SupEqUp is returned; 100
-            ' and 50 give 2.0, so SubEqUp is returned.
-            If (SubEqUp / DnPressure) < 1.9 Then
+            ' formula. Example: SonicEqUp 90 and DnPressure 50 give 1.8, so SubsonicEqUp is
+            ' returned; 100 and 50 give 2.0, so SonicEqUp is returned.
+            If (SonicEqUp / DnPressure) < 1.9 Then
                 Me.lbGLSon.Text = "Using subsonic equation"
-                ReturnStr = SupEqUp
+                ReturnStr = SubsonicEqUp
             Else
                 Me.lbGLSon.Text = "Using sonic equation"
-                ReturnStr = SubEqUp
+                ReturnStr = SonicEqUp
             End If
             If UsePSIG Then
                 ' Turns the absolute result back into gauge so it matches the units the user
@@ -94,7 +94,7 @@ Partial Public Class Form1
             End If
         End If
         ' If the rounded answer is rejected, nothing is written and the output box stays cleared.
-        If IsRid(myLohmRnd(ReturnStr)) Then
+        If isRid(myLohmRnd(ReturnStr)) Then
             MsgBox("The answer is very large.  Please try using different units.")
         Else
             tbGLOut1.Text = myLohmRnd(ReturnStr)

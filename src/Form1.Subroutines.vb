@@ -137,7 +137,7 @@ Partial Public Class Form1
         Dim VFact As Double                 'Holds the V-factor.
         Dim Lohms As Double                 'Holds the Lohms number
         Dim LLSpecGrav As Double            'Holds the specific gravity
-        Dim ErrTemperature As Boolean       'Used if error in temperature conversion.
+        Dim CalcError As Boolean            'Set when an error stops the calculation.
         ' Must run first. It sets LiqTLL and LiqTUL, used by the range checks just below, and SGM,
         ' SGB, VISCM and VISCB, used by the property correlations.
         LLFluidProp()   'Sets global variables SGM, SGB, VISCM, VISCB and UserFluid.
@@ -152,15 +152,15 @@ Partial Public Class Form1
         If TempF < LiqTLL Then
             TempWarning = "Warning! Temperature may not be less than " & Str(LiqTLL) & " deg F."
             MsgBox(TempWarning, MsgBoxStyle.OkOnly)
-            ErrTemperature = True
+            CalcError = True
         End If
         If TempF > LiqTUL Then
             TempWarning = "Warning! Temperature may not be greater than " & Str(LiqTUL) & " deg F."
             MsgBox(TempWarning, MsgBoxStyle.OkOnly)
-            ErrTemperature = True
+            CalcError = True
         End If
         'Do specific gravity
-        If ErrTemperature <> True Then
+        If CalcError <> True Then
             Dim LLArnoldvis As Double  'Viscosity as used in Arnold for the viscosity factor.
             If UserFluid = True Then
                 TempDouble = Val(Me.tbLLSG.Text)
@@ -192,7 +192,7 @@ Partial Public Class Form1
                 End If
             End If
             'Multiply as appropriate under this line.
-            If ErrTemperature = False Then
+            If CalcError = False Then
                 Dim LLFlowMult As Double    'Flow multiplier to give either gpm or klb/hr
                 Dim PresMult As Double      'Pressure multiplier to give psi.
                 ' LLFlowMul also sets LLGrav and LLFlowText, so it has to run before LLGrav is
@@ -202,16 +202,16 @@ Partial Public Class Form1
                 'Check that everything has been filled in.'
                 If Me.tbLLIn1.Text = "" Or Me.tbLLIn2.Text = "" Or Me.tbLLIn3.Text = "" Then
                     MsgBox("Please check that all boxes are filled in correctly.", MsgBoxStyle.OkOnly)
-                    ErrTemperature = True
+                    CalcError = True
                 End If
                 'Check that upstream pressure is greater than downstream
                 If (Me.rbLLLohms.Checked Or Me.rbLLFlow.Checked) _
                     AndAlso Val(Me.tbLLIn1.Text) <= Val(Me.tbLLIn2.Text) Then
                     MsgBox("Upstream pressure should be greater than the downstream pressure.")
-                    ErrTemperature = True
+                    CalcError = True
                 End If
                 'Perform the calculations and display the answer.
-                If ErrTemperature = False Then
+                If CalcError = False Then
                     If Me.rbLLLohms.Checked = True Then     'Lohms calculated.
                         UpPres = Val(Me.tbLLIn1.Text) * PresMult
                         DownPres = Val(Me.tbLLIn2.Text) * PresMult
@@ -306,7 +306,7 @@ Partial Public Class Form1
                                 ' finishes this pass, and ITerr then ends it.
                                 If VFact = 0 Or VFact <= Double.NegativeInfinity Then
                                     ITerr = True
-                                    ErrTemperature = True
+                                    CalcError = True
                                 End If
                                 If LLGrav = False Then 'Use standard form
                                     DiffPres = LLSpecGrav * (Flow ^ 2) * (Lohms ^ 2) / (20 * VFact) ^ 2
@@ -320,11 +320,11 @@ Partial Public Class Form1
                                     IterLoop = IterLoop + 1
                                 End If
                             Loop Until IterLoop > 500 Or ITerr = True
-                            If ErrTemperature = True Then
+                            If CalcError = True Then
                                 MsgBox("Error calculating V-Factor.  Please manually enter it.", MsgBoxStyle.OkOnly)
                             End If
                         End If
-                        If ErrTemperature = True Then
+                        If CalcError = True Then
                             Exit Function
                         Else
                             If VFact < 0.995 Then
@@ -361,11 +361,11 @@ Partial Public Class Form1
         '3.  Solving is done using log log interpolation.
         '4.  Upper and lower bracketing pressures are kept in
         '    UpperP, LowerP.
-        '5.  Upper and lower number designators are in Upper, Lower.
+        '5.  The rows of the lower and upper bracketing curves are in LowerRow, UpperRow.
         '6.  FindVFact is the preliminary value of V-Factor - it gets
         '    iterated back into another equation to find the final value.
         '*****************************************************************
-        Dim Upper, Lower As Integer
+        Dim LowerRow, UpperRow As Integer
         Dim VFact(9, 6) As Double
         Dim FindVFact, FindVFactOrig As Double
         Dim PressInt As Double
@@ -383,59 +383,59 @@ Partial Public Class Form1
              {0, 6.68, 0, 0, 0, 0, 0}}
         'VFact for long radius ells =====
         FindVFact = 0
-        ' Below 0.1 psid Upper stays 0, interpolation is skipped and 0 is returned. Callers treat
+        ' Below 0.1 psid LowerRow stays 0, interpolation is skipped and 0 is returned. Callers treat
         ' a V-factor of 0 as a failure.
         If DifPres < 0.1 Then
             MsgBox("Warning!  Pressure difference cannot be below 0.1 psid to calculate V-Factor.")
         ElseIf DifPres < 1 Then
             UpperP = 1
             LowerP = 0.1
-            Upper = 1
+            LowerRow = 1
         ElseIf DifPres < 6 Then
             UpperP = 6
             LowerP = 1
-            Upper = 2
+            LowerRow = 2
         ElseIf DifPres < 25 Then
             UpperP = 25
             LowerP = 6
-            Upper = 3
+            LowerRow = 3
         ElseIf DifPres < 100 Then
             UpperP = 100
             LowerP = 25
-            Upper = 4
+            LowerRow = 4
         ElseIf DifPres < 400 Then
             UpperP = 400
             LowerP = 100
-            Upper = 5
+            LowerRow = 5
         ElseIf DifPres < 1000 Then
             UpperP = 1000
             LowerP = 400
-            Upper = 6
+            LowerRow = 6
         ElseIf DifPres < 3000 Then
             UpperP = 3000
             LowerP = 1000
-            Upper = 7
+            LowerRow = 7
         ElseIf DifPres <= 10000 Then
             UpperP = 10000
             LowerP = 3000
-            Upper = 8
+            LowerRow = 8
         ElseIf DifPres > 10000 Then
             FindVFact = 1                   'If flow is laminar ignore
         Else
             MsgBox("Error Calculating V-Factor!")
         End If
-        If Upper <> 0 Then
-            Lower = Upper + 1
+        If LowerRow <> 0 Then
+            UpperRow = LowerRow + 1
             ' PressInt is 3.35 * log10(Visc), so Visc = 10 gives 3.35. Visc must be above zero:
             ' zero gives negative infinity and a negative value gives NaN.
             PressInt = (3.35 / Math.Log(10)) * (Math.Log(Visc) - Math.Log(1)) 'Log10=logn/log10
             Dim FindVFact3, FindVFact4 As Double
-            ' Row Upper is the curve at LowerP and row Upper+1 the curve at UpperP, because the
+            ' Row LowerRow is the curve at LowerP and row UpperRow the curve at UpperP, because the
             ' interpolation below returns FindVFact3 when DifPres equals LowerP. Rows 1 to 9
             ' therefore belong to 0.1, 1, 6, 25, 100, 400, 1000, 3000 and 10000 psid. Row 9 must
-            ' exist because Lower can reach 9. Row 0 is never read.
-            FindVFact3 = VFact(Upper, 1) + VFact(Upper, 2) * PressInt + VFact(Upper, 3) * (PressInt ^ 2) + VFact(Upper, 4) * (PressInt ^ 3) + VFact(Upper, 5) * (PressInt ^ 4) + VFact(Upper, 6) * (PressInt ^ 5)
-            FindVFact4 = VFact(Lower, 1) + VFact(Lower, 2) * PressInt + VFact(Lower, 3) * (PressInt ^ 2) + VFact(Lower, 4) * (PressInt ^ 3) + VFact(Lower, 5) * (PressInt ^ 4) + VFact(Lower, 6) * (PressInt ^ 5)
+            ' exist because UpperRow can reach 9. Row 0 is never read.
+            FindVFact3 = VFact(LowerRow, 1) + VFact(LowerRow, 2) * PressInt + VFact(LowerRow, 3) * (PressInt ^ 2) + VFact(LowerRow, 4) * (PressInt ^ 3) + VFact(LowerRow, 5) * (PressInt ^ 4) + VFact(LowerRow, 6) * (PressInt ^ 5)
+            FindVFact4 = VFact(UpperRow, 1) + VFact(UpperRow, 2) * PressInt + VFact(UpperRow, 3) * (PressInt ^ 2) + VFact(UpperRow, 4) * (PressInt ^ 3) + VFact(UpperRow, 5) * (PressInt ^ 4) + VFact(UpperRow, 6) * (PressInt ^ 5)
             ' A negative curve value would make the logarithms below undefined, so the function
             ' then returns 0.
             If FindVFact3 < 0 Or FindVFact4 < 0 Then
@@ -641,22 +641,22 @@ Partial Public Class Form1
         'gravity vs. temperature graph and returns specific gravity
         'under this line.
         '*****************************************************************************
-        Dim TempInC As Double
+        Dim TempOnChart As Double
         ' A chart coordinate from deg F: 60 F gives (140 / 20) * 0.603 = 4.221.
-        TempInC = CDbl(((TempInF + 80) / 20) * 0.603)
+        TempOnChart = CDbl(((TempInF + 80) / 20) * 0.603)
         Dim SpGr As Double
         ' SGM and SGB are passed ByVal, so these water overrides stay local. Between 4 and 6.02
         ' the values from LLFluidProp are used.
         If Me.cbLLFluid.SelectedIndex = 13 Then
-            If TempInC < 4 Then
+            If TempOnChart < 4 Then
                 SGM = -0.0462
                 SGB = 4.63
-            ElseIf TempInC > 6.02 Then
+            ElseIf TempOnChart > 6.02 Then
                 SGM = 0.1392
                 SGB = 5.56
             End If
         End If
-        SpGr = CDbl(-1 * SGM * TempInC + SGB) 'y=mx+b
+        SpGr = CDbl(-1 * SGM * TempOnChart + SGB) 'y=mx+b
         ' Maps the chart reading to specific gravity. For water at 60 F: 4.99 - 0.0446 * 4.221 =
         ' 4.802, then 0.6 + 4.802 / 0.6 * 0.05 = 1.000.
         SpGr = 0.6 + ((SpGr / 0.6) * 0.05)
