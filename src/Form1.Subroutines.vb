@@ -23,19 +23,19 @@ Partial Public Class Form1
             Case 0     'gpm
                 Multiplier = 1
                 LLGrav = False
-            Case 1     'm3/hr
+            Case 1     'L/min
                 Multiplier = 0.2641721
                 LLGrav = False
             Case 2     'ml/min
                 Multiplier = 0.0002641721
                 LLGrav = False
-            Case 3     '1000 lb/hr
+            Case 3     'in^3/min
                 Multiplier = 0.004329
                 LLGrav = False
-            Case 4     'Nm3/hr
+            Case 4     'PPH
                 Multiplier = 1
                 LLGrav = True
-            Case 5     'kg/hr
+            Case 5     'gm/min
                 Multiplier = 0.1321003963
                 LLGrav = True
         End Select
@@ -70,7 +70,7 @@ Partial Public Class Form1
     ''' Returns the factor that turns the selected pressure unit into psi. 2 bar gives 29.00754.
     ''' </summary>
     Public Function LLPresMul() As Double
-        'Reads the combo z for type pressure
+        'Reads the combo box for type pressure
         'Returns a multiplier to make local pressures into psi
         'Also sets local variable LLPresText to hold the text of the selection
         Dim Multiplier As Object
@@ -79,7 +79,7 @@ Partial Public Class Form1
                 Multiplier = 1
             Case 1      'bar
                 Multiplier = 14.50377
-            Case 2      'mbar
+            Case 2      'kPa
                 Multiplier = 0.1450377
             Case 3      'kp/cm2
                 Multiplier = 14.22334
